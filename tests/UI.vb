@@ -35,20 +35,28 @@ Module UI
     End Sub
 
     ''' <summary>
-    ''' Runs Open, which shows a modal dialog, and answers that dialog with Reply once it is up.
+    ''' Runs Open, which shows modal dialogs, and answers each with the next of Replies once it is up.
+    ''' A reply that fails closes its dialog, and the failure comes back when Open returns.
     ''' </summary>
-    Sub Answer(ByVal Open As Action, ByVal Reply As Action(Of Form))
+    Sub Answer(ByVal Open As Action, ByVal ParamArray Replies As Action(Of Form)())
+        Dim Answered As New List(Of Form)
+        Dim Failure As Exception = Nothing
         Dim Wait As New Timer With {.Interval = 200}
         AddHandler Wait.Tick, Sub()
-                                  Dim Dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(F) F.Modal)
-                                  If Dialog IsNot Nothing Then
-                                      Wait.Stop()
-                                      Reply(Dialog)
-                                  End If
+                                  Dim Dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(F) F.Modal AndAlso Not Answered.Contains(F))
+                                  If Dialog Is Nothing OrElse Answered.Count = Replies.Length Then Return
+                                  Answered.Add(Dialog)
+                                  Try
+                                      Replies(Answered.Count - 1)(Dialog)
+                                  Catch ex As Exception
+                                      Failure = ex
+                                      Dialog.Close()
+                                  End Try
                               End Sub
         Wait.Start()
         Open()
         Wait.Dispose()
+        If Failure IsNot Nothing Then Throw Failure
     End Sub
 
     ''' <summary>
