@@ -51,6 +51,9 @@ Public Class MainForm
             If Navigator.TabPages.Count = 1 Then
                 My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
             Else
+                ' Focus leaves the closing tab first: under Mono, removing the tab that holds the
+                ' focus hands it to the TabControl while its selection still points past the end.
+                Navigator.Focus()
                 Navigator.TabPages.RemoveAt(Navigator.SelectedIndex)
                 ' Selection jumps to the last tab, not to the closed tab's neighbour.
                 Navigator.SelectTab(Navigator.TabPages.Count - 1)

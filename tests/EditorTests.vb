@@ -141,6 +141,20 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub CloseTabWorksWithTheCaretInTheDocument()
+        Dim F = Start()
+        F.NewDoc()
+        Editor(F).Document.Focus()
+        Dim Said As String = Nothing
+        Answer(Sub() Editor(F).CloseTabToolStripMenuItem.PerformClick(), Sub(D)
+                                                                           Said = D.Text
+                                                                           D.Close()
+                                                                       End Sub)
+        Assert.Null(Said)
+        Assert.Equal("Start Page", F.Navigator.SelectedTab.Text)
+    End Sub
+
+    <Fact>
     Public Sub AboutShowsItsPictureAndNotice()
         Dim E = Opened("")
         E.AboutToolStripMenuItem1.PerformClick()
