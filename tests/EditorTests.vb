@@ -104,8 +104,8 @@ Public Class EditorTests
         Dim Chosen As Color
         Answer(Sub() E.ColorToolStripMenuItem.PerformClick(),
                Sub(D)
-                   Dim Swatch = Within(D).First(Function(C) C.GetType().Name = "SmallColorControl")
-                   GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Within(D).Where(Function(C) C.GetType() Is Swatch.GetType()).ElementAt(27), {EventArgs.Empty})
+                   Dim Swatch = Within(D).Where(Function(C) C.GetType().Name = "SmallColorControl").ElementAt(27)
+                   GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Swatch, {EventArgs.Empty})
                    Chosen = Within(D).First(Function(C) C.GetType() Is GetType(Panel)).BackColor
                    Press(D, "OK")
                End Sub)
