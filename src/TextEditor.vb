@@ -151,6 +151,9 @@ Public Class TextEditor
     Private Sub TextEditor_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' No Interval is set, so the timer keeps its default of 100 ms.
         time.Start()
+        ' Under Mono an auto-sized panel stays one row tall and hides the tool bar row under the
+        ' document; without AutoSize it takes the height of its rows.
+        ToolStripContainer1.TopToolStripPanel.AutoSize = False
     End Sub
 
     Private Sub time_Tick(sender As System.Object, e As System.EventArgs) Handles time.Tick

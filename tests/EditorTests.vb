@@ -86,6 +86,8 @@ Public Class EditorTests
     <Fact>
     Public Sub ToolbarItemsShowAndHideTheirBars()
         Dim E = Opened("")
+        Application.DoEvents()
+        Assert.InRange(E.FileBar.Bottom, 1, E.ToolStripContainer1.TopToolStripPanel.Height)
         Assert.True(E.FileBar.Visible)
         Assert.False(E.EditBar.Visible)
         E.FileToolbarToolStripMenuItem.PerformClick()
