@@ -44,7 +44,9 @@ Public Class SubForm
         AC.Document.Text = Text
         AR.Navigator.SelectedTab.Controls.Add(AC)
         AR.Show()
-        CloseTab()
+        ' CloseTab ends the program on the last tab, which would take the new window too; this window
+        ' closes alone instead.
+        If Navigator.TabPages.Count = 1 Then Close() Else CloseTab()
     End Sub
     Friend Sub CloseTab()
         Try

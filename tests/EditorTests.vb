@@ -140,6 +140,10 @@ Public Class EditorTests
         Editor(F).OpenInNewWindowToolStripMenuItem.PerformClick()
         Assert.Equal(2, Application.OpenForms.OfType(Of SubForm)().Count())
         Assert.Equal("New Document", F.Navigator.TabPages.Cast(Of TabPage)().Single().Text)
+
+        W.NewWindow("again", "New Document")
+        Assert.True(W.IsDisposed)
+        Assert.Equal(2, Application.OpenForms.OfType(Of MainForm)().Count())
     End Sub
 
     <Fact>
