@@ -1,49 +1,49 @@
 Public Class SubForm
     Friend Sub NewDoc()
-        Dim ALR As New TextEditor
+        Dim Editor As New TextEditor
         Navigator.TabPages.Add("New Document")
-        ALR.Name = "Text Editor"
-        ALR.Dock = DockStyle.Fill
+        Editor.Name = "Text Editor"
+        Editor.Dock = DockStyle.Fill
         ' The new tab is last, so Count - 1 selects it; the editor is added through SelectedTab,
         ' so this must run first.
         Navigator.SelectTab(Navigator.TabPages.Count - 1)
-        Navigator.SelectedTab.Controls.Add(ALR)
+        Navigator.SelectedTab.Controls.Add(Editor)
     End Sub
     Friend Sub OpenDoc(ByVal FN As String, ByVal SFN As String)
-        Dim ALW = New TextEditor
+        Dim Editor = New TextEditor
         ' The reader opens before the tab is added, so a missing file throws without leaving an
         ' empty tab.
-        Dim AL = New System.IO.StreamReader(FN)
+        Dim SR = New System.IO.StreamReader(FN)
         Navigator.TabPages.Add(SFN)
-        ALW.Name = "Text Editor"
-        ALW.Dock = DockStyle.Fill
-        ALW.Document.Text = AL.ReadToEnd
-        AL.Close()
+        Editor.Name = "Text Editor"
+        Editor.Dock = DockStyle.Fill
+        Editor.Document.Text = SR.ReadToEnd
+        SR.Close()
         Navigator.SelectTab(Navigator.TabPages.Count - 1)
-        Navigator.SelectedTab.Controls.Add(ALW)
+        Navigator.SelectedTab.Controls.Add(Editor)
     End Sub
     Friend Sub StartUp()
-        Dim ALD As New StartPage
+        Dim SP As New StartPage
         Navigator.TabPages.Add("Start Page")
-        ALD.Name = "SP"
-        ALD.Dock = DockStyle.Fill
+        SP.Name = "SP"
+        SP.Dock = DockStyle.Fill
         Navigator.SelectTab(Navigator.TabPages.Count - 1)
-        Navigator.SelectedTab.Controls.Add(ALD)
+        Navigator.SelectedTab.Controls.Add(SP)
     End Sub
     ''' <summary>
     ''' Title becomes both the tab text and the window caption; the new window's only tab is
     ''' selected, so SelectedTab is that tab.
     ''' </summary>
     Friend Sub NewWindow(ByVal Text As String, ByVal Title As String)
-        Dim AR As New MainForm
-        Dim AC As New TextEditor
-        AR.Navigator.TabPages.Add(Title)
-        AR.Text = "Callaria Writepad - " & Title
-        AC.Name = "Text Editor"
-        AC.Dock = DockStyle.Fill
-        AC.Document.Text = Text
-        AR.Navigator.SelectedTab.Controls.Add(AC)
-        AR.Show()
+        Dim NF As New MainForm
+        Dim Editor As New TextEditor
+        NF.Navigator.TabPages.Add(Title)
+        NF.Text = "Callaria Writepad - " & Title
+        Editor.Name = "Text Editor"
+        Editor.Dock = DockStyle.Fill
+        Editor.Document.Text = Text
+        NF.Navigator.SelectedTab.Controls.Add(Editor)
+        NF.Show()
         ' CloseTab ends the program on the last tab, which would take the new window too; this window
         ' closes alone instead.
         If Navigator.TabPages.Count = 1 Then Close() Else CloseTab()
@@ -62,7 +62,7 @@ Public Class SubForm
         End Try
     End Sub
 
-    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SubForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
