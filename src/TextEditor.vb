@@ -46,7 +46,7 @@ Public Class TextEditor
         MainForm.OpenDoc(Open.FileName, Open.SafeFileName)
     End Sub
 
-    Private Sub CloseTabToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles CloseTabToolStripMenuItem.Click
+    Private Sub CloseTabToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CloseTabToolStripMenuItem.Click
         MainForm.CloseTab()
     End Sub
 
@@ -106,19 +106,19 @@ Public Class TextEditor
     End Sub
 
     Private Sub FindToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FindToolStripMenuItem.Click
-        Dim teks, HAsil As String
+        Dim teks, Hasil As String
         ' An empty entry, as from Cancel, makes InStr return 1 on non-empty text, so an empty
         ' selection at the start follows.
         teks = InputBox("Enter text to be found")
-        ' InStr counts from 1 and gives 0 when nothing matches; HAsil holds that number as a
+        ' InStr counts from 1 and gives 0 when nothing matches; Hasil holds that number as a
         ' string and is turned back into a Boolean here. For example, finding "lo" in "hello"
         ' gives 4, so the selection starts at 3.
-        HAsil = InStr(Document.Text, teks)
-        If HAsil Then
+        Hasil = InStr(Document.Text, teks)
+        If Hasil Then
             ' Focus comes first because with the box's default HideSelection the highlight only
             ' shows while it has focus.
             Document.Focus()
-            Document.SelectionStart = HAsil - 1
+            Document.SelectionStart = Hasil - 1
             Document.SelectionLength = Len(teks)
         Else
             MsgBox("Text not found.")
@@ -128,10 +128,10 @@ Public Class TextEditor
 
     Private Sub FontToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FontToolStripMenuItem.Click
         Try
-            Dim Fornt As New FontDialog
-            Fornt.Font = (Document.Font)
+            Dim FD As New FontDialog
+            FD.Font = Document.Font
             ' Setting Font here changes the whole box, not just the selection.
-            If Fornt.ShowDialog = Windows.Forms.DialogResult.OK Then Document.Font = Fornt.Font
+            If FD.ShowDialog = Windows.Forms.DialogResult.OK Then Document.Font = FD.Font
         Catch ex As Exception
 
         End Try
@@ -140,9 +140,9 @@ Public Class TextEditor
 
     Private Sub ColorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ColorToolStripMenuItem.Click
         Try
-            Dim Fornt As New ColorDialog
-            Fornt.Color = (Document.ForeColor)
-            If Fornt.ShowDialog = Windows.Forms.DialogResult.OK Then Document.ForeColor = Fornt.Color
+            Dim CD As New ColorDialog
+            CD.Color = Document.ForeColor
+            If CD.ShowDialog = Windows.Forms.DialogResult.OK Then Document.ForeColor = CD.Color
         Catch ex As Exception
 
         End Try
